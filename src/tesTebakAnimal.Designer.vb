@@ -29,6 +29,7 @@ Partial Class tesTebakAnimal
         Me.Button7 = New System.Windows.Forms.Button()
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.Label7 = New System.Windows.Forms.Label()
+        Me.Button6 = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Label2
@@ -94,6 +95,24 @@ Partial Class tesTebakAnimal
         Me.Label7.TabIndex = 52
         Me.Label7.Text = "( Mulai )"
         '
+        'Button6
+        '
+        Me.Button6.BackColor = System.Drawing.Color.Transparent
+        Me.Button6.BackgroundImage = Global.JavaneseFun.My.Resources.Resources.woodbutton1_copy
+        Me.Button6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button6.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Button6.FlatAppearance.BorderSize = 0
+        Me.Button6.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Yellow
+        Me.Button6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button6.Font = New System.Drawing.Font("Gabriola", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button6.ForeColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.Button6.Location = New System.Drawing.Point(62, 662)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(125, 57)
+        Me.Button6.TabIndex = 59
+        Me.Button6.Text = "BACK"
+        Me.Button6.UseVisualStyleBackColor = False
+        '
         'tesTebakAnimal
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -107,6 +126,7 @@ Partial Class tesTebakAnimal
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Button7)
         Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.Button6)
         Me.DoubleBuffered = True
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -122,4 +142,5 @@ Partial Class tesTebakAnimal
     Friend WithEvents Button7 As System.Windows.Forms.Button
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Button6 As System.Windows.Forms.Button
 End Class

@@ -47,7 +47,7 @@ Public Class tesTebakBody
             xUrutanUser = value
         End Set
     End Property
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Me.Close()
         startStudy.Show()
     End Sub

@@ -34,7 +34,7 @@ Public Class tesTebakDay
         End Set
     End Property
 
-    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
         Me.Close()
         startStudy.Show()
     End Sub

@@ -15,8 +15,12 @@ Public Class FormUser
     End Property
 
     Private Sub FormUser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If System.IO.File.Exists("User.txt") AndAlso System.IO.File.ReadAllText("User.txt") <> "" Then
-            For Each xBaris As String In Split(System.IO.File.ReadAllText("User.txt"), vbNewLine)
+        If Not System.IO.File.Exists("User.txt") Then
+            Exit Sub
+        End If
+        Dim xIsi As String = System.IO.File.ReadAllText("User.txt")
+        If xIsi <> "" Then
+            For Each xBaris As String In Split(xIsi, vbNewLine)
                 ListBox1.Items.Add(Split(xBaris, ",")(0))
             Next
         End If

@@ -51,7 +51,7 @@ Public Class startStudy
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' One sentence a line of Acak.txt; after the last line it starts again at the first.
-        Dim xSoal() As String = Split(System.IO.File.ReadAllText("Acak.txt"), vbNewLine)
+        Dim xSoal() As String = Split(System.IO.File.ReadAllText("Acak.txt").TrimEnd(vbCrLf.ToCharArray()), vbNewLine)
         xUrutanSoal = (xUrutanSoal + 1) Mod xSoal.Length
         PanelAcak1.refreshSoal(xSoal(xUrutanSoal))
     End Sub

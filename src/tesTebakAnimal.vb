@@ -14,7 +14,7 @@ Public Class tesTebakAnimal
 
     Sub New()
 
-        xSoal = Split(File.ReadAllText("TebakAnimal.txt"), vbNewLine)
+        xSoal = Split(File.ReadAllText("TebakAnimal.txt").TrimEnd(vbCrLf.ToCharArray()), vbNewLine)
         ReDim xLabelSoal(UBound(xSoal))
         ReDim xPilihan(UBound(xSoal))
         ReDim xJawaban(UBound(xSoal))

@@ -14,7 +14,7 @@ Public Class tesTebakBody
 
     Sub New()
 
-        xSoal = Split(File.ReadAllText("TebakBody.txt"), vbNewLine)
+        xSoal = Split(File.ReadAllText("TebakBody.txt").TrimEnd(vbCrLf.ToCharArray()), vbNewLine)
         ReDim xLabelSoal(UBound(xSoal))
         ReDim xPilihan(UBound(xSoal))
         ReDim xJawaban(UBound(xSoal))

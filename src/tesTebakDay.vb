@@ -5,7 +5,7 @@ Public Class tesTebakDay
     ''' Read when the form is constructed, relative to the working directory. Every array below gets
     ''' one slot per line.
     ''' </summary>
-    Private xSoal() As String = Split(System.IO.File.ReadAllText("TebakDay.txt"), vbNewLine)
+    Private xSoal() As String = Split(System.IO.File.ReadAllText("TebakDay.txt").TrimEnd(vbCrLf.ToCharArray()), vbNewLine)
     Private xLabelSoal(UBound(xSoal)) As String
     Private xPilihan(UBound(xSoal)) As String
     Private xJawaban(UBound(xSoal)) As Integer

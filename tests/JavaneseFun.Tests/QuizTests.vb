@@ -9,6 +9,17 @@ Public Class QuizTests
         Asks(New tesTebakDay, "TebakDay.txt")
     End Sub
 
+    <Fact>
+    Sub AQuizFileEndingWithALineBreakAsksTheSameQuestions()
+        Fresh()
+        For Each file As String In {"TebakAnimal.txt", "TebakBody.txt", "TebakDay.txt"}
+            IO.File.AppendAllText(file, vbCrLf)
+        Next
+        Asks(New tesTebakAnimal, "TebakAnimal.txt")
+        Asks(New tesTebakBody, "TebakBody.txt")
+        Asks(New tesTebakDay, "TebakDay.txt")
+    End Sub
+
     Private Sub Asks(ByVal quiz As Form, ByVal file As String)
         quiz.Show()
         Klik(quiz.Controls("Button7"))

@@ -23,6 +23,19 @@ Public Class StudyTests
     End Sub
 
     <Fact>
+    Sub NextGoesRoundWhenTheSentenceFileEndsWithALineBreak()
+        Fresh()
+        Dim kalimat() As String = Lines("Acak.txt")
+        IO.File.AppendAllText("Acak.txt", vbCrLf)
+        Forms.startStudy.Show()
+        For i As Integer = 0 To kalimat.Length
+            Klik(Forms.startStudy.Button5)
+        Next
+        Klik(Forms.startStudy.PanelAcak1.btnCek)
+        Assert.Equal(kalimat(0).Split(","c)(0), Forms.startStudy.PanelAcak1.lblCheck.Text)
+    End Sub
+
+    <Fact>
     Sub EachButtonHidesTheStudyScreenAndOpensItsWindow()
         Fresh()
         Opens(Of tesTebakAnimal)(Forms.startStudy.Button1)

@@ -58,10 +58,10 @@ Public Class tesTebakDay
     Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
         RandomizeArray(xSoal)
         For i = 0 To UBound(xLabelSoal)
-            Dim oVerb As New TebakKata
+            Dim clSoal As New TebakKata
             xLabelSoal.Reverse()
-            With oVerb
-                .Left = Me.Width / 2 - oVerb.Width / 2
+            With clSoal
+                .Left = Me.Width / 2 - clSoal.Width / 2
                 .Top = 150
                 .Soal = xLabelSoal(i)
                 .Jawaban = xJawaban(i)
@@ -72,7 +72,7 @@ Public Class tesTebakDay
                 ' ImageList order, and more than six lines throws here.
                 .refreshSoal(Me.ImageList1.Images(i))
             End With
-            Me.Controls.Add(oVerb)
+            Me.Controls.Add(clSoal)
         Next
         Button7.Visible = False
         Label7.Visible = False

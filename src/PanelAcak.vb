@@ -34,7 +34,7 @@ Public Class PanelAcak
 
         ' The sentence needs at least four space-separated words, or the lookups below fail; words
         ' past the fourth are never shown.
-        Dim jumlah As String() = Split(xJowo(0), " ")
+        Dim kata As String() = Split(xJowo(0), " ")
 
         xCheck = xJowo(0)
 
@@ -53,25 +53,23 @@ Public Class PanelAcak
 
             index = rnd.[Next](0, List.Count)
 
-            Dim temp = List(index)
-
-            arr(List.Count) = CInt(temp)  ' loads the random array
+            arr(List.Count) = CInt(List(index))  ' loads the random array
 
             List.RemoveAt(index)   ' this is needed to get differnt random values each time
 
         Loop
 
         ' Subtracting 1 turns the 1-based picks into word indexes 0 to 3.
-        AcakKata1.Label1.Text = jumlah(arr(1) - 1)
-        AcakKata2.Label1.Text = jumlah(arr(2) - 1)
-        AcakKata3.Label1.Text = jumlah(arr(3) - 1)
-        AcakKata4.Label1.Text = jumlah(arr(4) - 1)
+        AcakKata1.Label1.Text = kata(arr(1) - 1)
+        AcakKata2.Label1.Text = kata(arr(2) - 1)
+        AcakKata3.Label1.Text = kata(arr(3) - 1)
+        AcakKata4.Label1.Text = kata(arr(4) - 1)
 
         For i As Integer = 1 To 4 Step 1
-            ComboBox1.Items.Add(jumlah(arr(i) - 1))
-            ComboBox2.Items.Add(jumlah(arr(i) - 1))
-            ComboBox3.Items.Add(jumlah(arr(i) - 1))
-            ComboBox4.Items.Add(jumlah(arr(i) - 1))
+            ComboBox1.Items.Add(kata(arr(i) - 1))
+            ComboBox2.Items.Add(kata(arr(i) - 1))
+            ComboBox3.Items.Add(kata(arr(i) - 1))
+            ComboBox4.Items.Add(kata(arr(i) - 1))
         Next
 
         btnCek.Visible = True
